@@ -1,0 +1,2 @@
+Public Class frmMes
+End Class
