@@ -78,7 +78,15 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Property
 
         ''' <summary>The outline in the container's coordinates, for painting and hit tests.</summary>
-        Friend MustOverride Function Outline() As GraphicsPath
+        Private Function Outline() As GraphicsPath
+            Dim path As New GraphicsPath()
+            If TypeOf Me Is OvalShape Then
+                path.AddEllipse(New Rectangle(_location, _size))
+            Else
+                path.AddRectangle(New Rectangle(_location, _size))
+            End If
+            Return path
+        End Function
 
         Private Sub Change(apply As Action)
             Dim before As New Rectangle(_location, _size)
@@ -124,22 +132,10 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
     Public Class RectangleShape
         Inherits Shape
-
-        Friend Overrides Function Outline() As GraphicsPath
-            Dim path As New GraphicsPath()
-            path.AddRectangle(New Rectangle(Location, Size))
-            Return path
-        End Function
     End Class
 
     Public Class OvalShape
         Inherits Shape
-
-        Friend Overrides Function Outline() As GraphicsPath
-            Dim path As New GraphicsPath()
-            path.AddEllipse(New Rectangle(Location, Size))
-            Return path
-        End Function
     End Class
 
     Public Class ShapeCollection
