@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>One test a job of JOBS.md, then the rules and error paths those jobs rest on.</summary>
 Public Class JobTests
     Private Const ABOUT As String = "'fun encrypting'"
@@ -113,7 +111,7 @@ Public Class JobTests
         Press(k.down3)
         Assert.Equal("5", k.lb3.Text)
         k.lb1.Text = "0"
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k.llNew, {New LinkLabelLinkClickedEventArgs(k.llNew.Links(0))})
+        Raise(k.llNew, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(k.llNew.Links(0)))
         Assert.InRange(CInt(k.lb1.Text), 1, 8)
     End Sub
 
@@ -155,10 +153,7 @@ Public Class JobTests
         Dim f As frmMain = Fresh()
         f.rtbIN.Text = "stop this run please"
         f.cmdDO.PerformClick()
-        Dim until As Date = Date.Now.AddSeconds(30)
-        While f.rtbOUT.TextLength = 0 AndAlso Date.Now < until
-            Application.DoEvents()
-        End While
+        WaitWhile(Function() f.rtbOUT.TextLength = 0)
         f.cmdClr.PerformClick()
         Assert.False(f.timS.Enabled)
         Assert.Equal("", f.rtbOUT.Text)

@@ -22,12 +22,17 @@ Module Program
         Return f
     End Function
 
-    ''' <summary>Lets timS tick until the run ends.</summary>
-    Sub RunTimer()
+    ''' <summary>Lets the forms run, timS ticking, while condition holds, for 30 seconds at most.</summary>
+    Sub WaitWhile(condition As Func(Of Boolean))
         Dim until As Date = Date.Now.AddSeconds(30)
-        While Main().timS.Enabled AndAlso Date.Now < until
+        While condition() AndAlso Date.Now < until
             Application.DoEvents()
         End While
+    End Sub
+
+    ''' <summary>Lets timS tick until the run ends.</summary>
+    Sub RunTimer()
+        WaitWhile(Function() Main().timS.Enabled)
     End Sub
 
     Function Encrypt(text As String) As String
@@ -60,8 +65,7 @@ Module Program
     ''' <summary>A left-button press or release at the middle of a key editor dot.</summary>
     Sub Mouse(dot As Shape, what As String)
         Dim p As Point = dot.Location + New Size(dot.Size.Width \ 2, dot.Size.Height \ 2)
-        Dim e As New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)
-        GetType(Control).GetMethod(what, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main().CKey1.ShapeContainer1, {e})
+        Raise(Main().CKey1.ShapeContainer1, what, New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
     End Sub
 
     Sub Press(dot As Shape)
@@ -70,7 +74,11 @@ Module Program
     End Sub
 
     Sub CtrlV()
-        Dim e As New KeyEventArgs(Keys.Control Or Keys.V)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main().rtbIN, {e})
+        Raise(Main().rtbIN, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.V))
+    End Sub
+
+    ''' <summary>Calls a control's protected On... method, as its window would on input.</summary>
+    Sub Raise(target As Control, what As String, e As EventArgs)
+        target.GetType().GetMethod(what, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 End Module
