@@ -84,7 +84,7 @@ Public Class frmMain
                 cmdPaste.Enabled = True
                 cmdSwitch.Enabled = True
                 timS.Enabled = False
-                rtbIN.ReadOnly = False
+                rtbIN.ReadOnly = True
             End If
             counterik += 1
             rsBar.Width = counterik * (374 / dectext.Length)
@@ -202,7 +202,7 @@ Public Class frmMain
         cmdPaste.Enabled = True
         cmdSwitch.Enabled = True
         rtbOUT.ZoomFactor = 1.0F
-        rtbIN.ReadOnly = False
+        rtbIN.ReadOnly = (Me.Text = "NumberMe - DECRYPT MODE")
         Me.rtbIN.Focus()
     End Sub
 
@@ -306,7 +306,7 @@ Public Class frmMain
 
             Reset()
 
-            ' Must come after Reset, which sets ReadOnly back to False. Input in this mode then
+            ' Reset already sets ReadOnly from the title set above. Input in this mode then
             ' arrives only through paste.
             rtbIN.ReadOnly = True
 

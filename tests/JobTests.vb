@@ -40,13 +40,14 @@ Public Class JobTests
     <Fact>
     Sub Decrypt_GivesBackTheTextInLowerCase()
         Dim f As frmMain = Fresh()
-        Encrypt("Meet me at Noon, 12:30!")
+        Encrypt("Meet me at Noon," & vbCrLf & "12:30!")
         f.cmdCopy.PerformClick()
         f.cmdSwitch.PerformClick()
         f.cmdPaste.PerformClick()
         f.cmdDec.PerformClick()
         RunTimer()
-        Assert.Equal("meet me at noon, 12:30!", f.rtbOUT.Text)
+        Assert.Equal("meet me at noon," & vbCr & "12:30!", f.rtbOUT.Text)
+        Assert.True(f.rtbIN.ReadOnly)
     End Sub
 
     <Fact>
@@ -76,6 +77,8 @@ Public Class JobTests
         Assert.Equal("NumberMe - DECRYPT MODE", f.Text)
         Assert.True(f.cmdDec.Visible)
         Assert.False(f.cmdDO.Visible)
+        Assert.True(f.rtbIN.ReadOnly)
+        f.cmdClr.PerformClick()
         Assert.True(f.rtbIN.ReadOnly)
         Assert.True(k.down3.Enabled)
         Assert.Equal(Color.Yellow, k.up1.BackColor)
