@@ -92,7 +92,8 @@ Public Class frmMain
     End Sub
 
     Private Sub cmdDec_Click(sender As System.Object, e As System.EventArgs) Handles cmdDec.Click
-        If rtbIN.TextLength < 15 Then
+        ' decProc reads key digits up to 35 places from the end, so shorter numbers are refused.
+        If rtbIN.Text.Trim().Length < 35 Then
             frmMes.lblMes.Text = "You need to paste your numbers first"
             frmMes.ShowDialog()
             Exit Sub
