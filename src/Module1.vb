@@ -15,6 +15,13 @@ Module Module1
         For i = 0 To frmMain.rtbIN.Text.Length - 1
             inputchar = frmMain.rtbIN.Text.Chars(i)
             Getcode()
+            ' A character without a code would be lost, so the text is refused. A carriage return
+            ' is left out: the line feed after it keeps the line break.
+            If gencode = "" And Asc(inputchar) <> 13 Then
+                frmMes.lblMes.Text = "Some characters can not be encrypted"
+                frmMes.ShowDialog()
+                Exit Sub
+            End If
             outcode = outcode & gencode
         Next
         For i = 1 To Int(frmMain.rtbIN.Text.Length / 2)

@@ -28,11 +28,13 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Sub Encrypt_RefusesFewerThan15Characters()
+    Sub Encrypt_RefusesFewerThan15CharactersAndCharactersWithoutACode()
         Dim f As frmMain = Fresh()
         f.rtbIN.Text = "fourteen chars"
         Assert.Equal(Color.Red, f.lblUsed.ForeColor)
         Assert.Equal("You need to enter at least 15 characters", Message(AddressOf f.cmdDO.PerformClick))
+        f.rtbIN.Text = "привет мир, как дела"
+        Assert.Equal("Some characters can not be encrypted", Message(AddressOf f.cmdDO.PerformClick))
         Assert.False(f.timS.Enabled)
         Assert.Equal("", f.rtbOUT.Text)
     End Sub
