@@ -29,12 +29,14 @@ Module Module1
             Dim sti As Integer = Int((outcode.Length - i) * Rnd()) + i
             outcode = outcode.Insert(sti, "0")
         Next
-        key = CInt((frmMain.CKey1.lb1.Text & frmMain.CKey1.lb2.Text & frmMain.CKey1.lb3.Text & frmMain.CKey1.lb4.Text & frmMain.CKey1.lb5.Text)) - 1111
-        outcode = outcode.Insert(outcode.Length - 30, key.ToString.Chars(2))
-        outcode = outcode.Insert(outcode.Length - 25, key.ToString.Chars(1))
-        outcode = outcode.Insert(outcode.Length - 20, key.ToString.Chars(0))
-        outcode = outcode.Insert(outcode.Length - 15, key.ToString.Chars(4))
-        outcode = outcode.Insert(outcode.Length - 10, key.ToString.Chars(3))
+        ' Kept within 0..99999 and written with five digits, so a key set below 11111 in decrypt
+        ' mode still gives five key digits.
+        key = (CInt((frmMain.CKey1.lb1.Text & frmMain.CKey1.lb2.Text & frmMain.CKey1.lb3.Text & frmMain.CKey1.lb4.Text & frmMain.CKey1.lb5.Text)) - 1111 + 100000) Mod 100000
+        outcode = outcode.Insert(outcode.Length - 30, key.ToString("00000").Chars(2))
+        outcode = outcode.Insert(outcode.Length - 25, key.ToString("00000").Chars(1))
+        outcode = outcode.Insert(outcode.Length - 20, key.ToString("00000").Chars(0))
+        outcode = outcode.Insert(outcode.Length - 15, key.ToString("00000").Chars(4))
+        outcode = outcode.Insert(outcode.Length - 10, key.ToString("00000").Chars(3))
         outcode = outcode.Substring(outcode.Length - 17, 17) & outcode.Remove(outcode.Length - 17, 17)
         counterik = 0
         frmMain.rsBar.Width = 1
@@ -50,7 +52,7 @@ Module Module1
         enctext = enctext & enctext.Substring(0, 17)
         enctext = enctext.Remove(0, 17)
         enckey = enctext.Chars(enctext.Length - 23) & enctext.Chars(enctext.Length - 29) & enctext.Chars(enctext.Length - 35) & enctext.Chars(enctext.Length - 11) & enctext.Chars(enctext.Length - 17)
-        If CInt(enckey) + 1111 <> CInt(frmMain.CKey1.lb1.Text & frmMain.CKey1.lb2.Text & frmMain.CKey1.lb3.Text & frmMain.CKey1.lb4.Text & frmMain.CKey1.lb5.Text) Then
+        If (CInt(enckey) + 1111) Mod 100000 <> CInt(frmMain.CKey1.lb1.Text & frmMain.CKey1.lb2.Text & frmMain.CKey1.lb3.Text & frmMain.CKey1.lb4.Text & frmMain.CKey1.lb5.Text) Then
             frmMes.lblMes.Text = "Incorrect numbers or encryption key"
             frmMes.ShowDialog()
             Exit Sub

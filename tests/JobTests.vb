@@ -119,6 +119,7 @@ Public Class JobTests
         Press(k.down3)
         Assert.Equal("5", k.lb3.Text)
         k.lb1.Text = "0"
+        Assert.Matches("^[0-9]+$", Encrypt("a key led by zero"))
         Raise(k.llNew, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(k.llNew.Links(0)))
         Assert.InRange(CInt(k.lb1.Text), 1, 8)
     End Sub
