@@ -47,10 +47,10 @@ Public Class frmInfo
         ' Chartreuse and cmdNMU_Click to Orange, so a color changed there must be changed here
         ' too.
         If rtbText.ForeColor = Color.Chartreuse Then
-            wb.Navigate("http://downloads.example/down/NumberMePS.exe")
+            wb.Navigate("https://downloads.example/down/NumberMePS.exe")
         End If
         If rtbText.ForeColor = Color.Orange Then
-            wb.Navigate("http://downloads.example/down/NumberMeUS.exe")
+            wb.Navigate("https://downloads.example/down/NumberMeUS.exe")
         End If
         ' Only wb_DocumentCompleted turns the button back on, so it stays disabled until the
         ' hidden browser finishes a navigation.
