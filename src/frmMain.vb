@@ -23,20 +23,20 @@ Public Class frmMain
     ''' caller.
     ''' </summary>
     Private Sub Pismo()
-        Dim inner As Integer = lblUsed.Text
-        If inner < 80 Then
+        Dim used As Integer = lblUsed.Text
+        If used < 80 Then
             rtbOUT.ZoomFactor = 0.9F
-        ElseIf inner < 100 Then
+        ElseIf used < 100 Then
             rtbOUT.ZoomFactor = 0.8F
-        ElseIf inner < 140 Then
+        ElseIf used < 140 Then
             rtbOUT.ZoomFactor = 0.7F
-        ElseIf inner < 180 Then
+        ElseIf used < 180 Then
             rtbOUT.ZoomFactor = 0.6F
-        ElseIf inner < 250 Then
+        ElseIf used < 250 Then
             rtbOUT.ZoomFactor = 0.51F
-        ElseIf inner < 360 Then
+        ElseIf used < 360 Then
             rtbOUT.ZoomFactor = 0.4F
-        ElseIf inner < 481 Then
+        ElseIf used < 481 Then
             rtbOUT.ZoomFactor = 0.365F
         End If
     End Sub
