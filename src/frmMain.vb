@@ -305,11 +305,9 @@ Public Class frmMain
             CKey1.down5.BackColor = Color.Yellow
             CKey1.down5.Enabled = True
 
+            ' Reset sets ReadOnly from the title set above, so input in this mode arrives only
+            ' through paste.
             Reset()
-
-            ' Reset already sets ReadOnly from the title set above. Input in this mode then
-            ' arrives only through paste.
-            rtbIN.ReadOnly = True
 
         Else
             'enc mode
